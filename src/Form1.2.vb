@@ -402,4 +402,8 @@ Partial Public Class Form1
         ' whatever that load sets.
         LoadFromFile()
     End Sub
+
+    Private Sub b_SaveData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_SaveData.Click
+        SaveData()
+    End Sub
 End Class
