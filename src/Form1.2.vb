@@ -406,4 +406,8 @@ Partial Public Class Form1
     Private Sub b_SaveData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_SaveData.Click
         SaveData()
     End Sub
+
+    Private Sub b_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_close.Click
+        Me.Close()
+    End Sub
 End Class
