@@ -275,6 +275,7 @@ Partial Public Class Form1
                 Dim XAnnGroup As XmlNode
                 XAnnGroup = XDoc2.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
                 Dim GroupSayRAW As String = XAnnGroup.Attributes("OnActivate").Value
+                GroupTextRaw = GroupSayRAW
                 Dim GroupSay As String
                 Dim tmpPosStart As Integer
                 Dim tmpPosEnd As Integer
@@ -314,6 +315,7 @@ Partial Public Class Form1
                 Dim XAnnTell As XmlNode
                 XAnnTell = XDoc2.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
                 Dim TellSayRAW As String = XAnnTell.Attributes("OnActivate").Value
+                TellTextRaw = TellSayRAW
                 Dim TellSay As String
                 Dim tmpPosStart As Integer
                 Dim tmpPosEnd As Integer
