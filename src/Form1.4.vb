@@ -258,11 +258,11 @@ Partial Public Class Form1
             ' The attribute gets a CR LF, the raidsay line twice, and "Activated=false", each line
             ' ended by CR LF. Each raidsay line uses the same converted text.
             str1 = Chr(13).ToString & Chr(10).ToString & "raidsay=" & str1 & Chr(13).ToString & Chr(10).ToString & "raidsay=" & str1 & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = str1
+            nd13.Attributes.GetNamedItem("OnActivate").Value = str1
         Else
             ' When RaidTextOK is False, the stored raw text is written unchanged and none of the
             ' conversion above applies.
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = RaidTextRaw
+            nd13.Attributes.GetNamedItem("OnActivate").Value = RaidTextRaw
         End If
 
         nd13 = XMLdoc.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
@@ -303,9 +303,9 @@ Partial Public Class Form1
             Loop
             ' Same layout as the raid text, with gsay lines instead.
             gstr1 = Chr(13).ToString & Chr(10).ToString & "gsay=" & gstr1 & Chr(13).ToString & Chr(10).ToString & "gsay=" & gstr1 & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = gstr1
+            nd13.Attributes.GetNamedItem("OnActivate").Value = gstr1
         Else
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = GroupTextRaw
+            nd13.Attributes.GetNamedItem("OnActivate").Value = GroupTextRaw
         End If
 
         nd13 = XMLdoc.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
@@ -351,9 +351,9 @@ Partial Public Class Form1
             ' Each tell line puts the target reference and ## ahead of the converted text, and the
             ' line is written twice like the raid and group lines.
             tstr = Chr(13).ToString & Chr(10).ToString & "tell=(Parent.Parent.RATar)##" & tstr & Chr(13).ToString & Chr(10).ToString & "tell=(Parent.Parent.RATar)##" & tstr & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = tstr
+            nd13.Attributes.GetNamedItem("OnActivate").Value = tstr
         Else
-            nd13.Attributes.GetNamedItem("OnActivate").InnerXml = TellTextRaw
+            nd13.Attributes.GetNamedItem("OnActivate").Value = TellTextRaw
         End If
 
         ' Only the save is guarded. An exception while loading, or a missing node or attribute

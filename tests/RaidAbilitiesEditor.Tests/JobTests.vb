@@ -68,7 +68,7 @@ Public Class JobTests
         Dim group As String = vbCrLf & "gsay=hi" & vbCrLf
         NewFolder("<Button Name=""RaidAnnounce"" OnActivate=""", "<Button Name=""RaidAnnounce"" OnActivate=""say hi"" Old=""",
                   "<Button Name=""GroupAnnounce"" OnActivate=""", "<Button Name=""GroupAnnounce"" OnActivate=""&#xD;&#xA;gsay=hi&#xD;&#xA;"" Old=""",
-                  "<Button Name=""TellAnnounce"" OnActivate=""", "<Button Name=""TellAnnounce"" OnActivate=""tell hi"" Old=""")
+                  "<Button Name=""TellAnnounce"" OnActivate=""", "<Button Name=""TellAnnounce"" OnActivate=""tell R&amp;R"" Old=""")
         Using answers As New Answers("Yes", "No", "OK", "No", "OK", "OK"), form As RaidAbilitiesEditor.Form1 = Open()
             Assert.Equal(RaidDefault, Box(Of TextBox)(form, "RaidText").Text)
             Assert.False(Box(Of TextBox)(form, "GroupText").Enabled)
@@ -79,7 +79,7 @@ Public Class JobTests
         Dim saved As New XmlDocument()
         saved.Load(FilePath)
         Assert.Equal(group, saved.SelectSingleNode("//Button[@Name='GroupAnnounce']/@OnActivate").Value)
-        Assert.Equal("tell hi", saved.SelectSingleNode("//Button[@Name='TellAnnounce']/@OnActivate").Value)
+        Assert.Equal("tell R&R", saved.SelectSingleNode("//Button[@Name='TellAnnounce']/@OnActivate").Value)
     End Sub
 
     <Fact>
@@ -139,7 +139,7 @@ Public Class JobTests
             Box(Of TextBox)(form, "s2name").Text = "Tanks"
             Box(Of CheckBox)(form, "UseNum").Checked = True
             Box(Of TextBox)(form, "RaidText").Text = "Casting (Spell/CA) on (Character) now"
-            Box(Of TextBox)(form, "GroupText").Text = "(Spell/CA) is up"
+            Box(Of TextBox)(form, "GroupText").Text = "(Spell/CA) is up <3 & ready"
             Box(Of TextBox)(form, "TellText").Text = "Thanks (Character), (Spell/CA) is up"
             Box(Of Button)(form, "b_SaveData").PerformClick()
             Assert.Equal({"Saved"}, answers.Captions)
@@ -160,7 +160,7 @@ Public Class JobTests
             Assert.Equal("Tanks", Box(Of TextBox)(form, "s2name").Text)
             Assert.True(Box(Of CheckBox)(form, "UseNum").Checked)
             Assert.Equal("Casting (Spell/CA) on (Character) now", Box(Of TextBox)(form, "RaidText").Text)
-            Assert.Equal("(Spell/CA) is up", Box(Of TextBox)(form, "GroupText").Text)
+            Assert.Equal("(Spell/CA) is up <3 & ready", Box(Of TextBox)(form, "GroupText").Text)
             Assert.Equal("Thanks (Character), (Spell/CA) is up", Box(Of TextBox)(form, "TellText").Text)
         End Using
     End Sub
