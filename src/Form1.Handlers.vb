@@ -94,7 +94,7 @@ Partial Public Class Form1
         ' check below fail.
         Dim Current As DirectoryInfo = New DirectoryInfo(Environment.CurrentDirectory)
 
-        FetishFolder = Current.Parent.FullName.ToString()
+        FetishFolder = Current.Parent.FullName
 
         If Not File.Exists(FetishFolder & "\_Fetish_mainhud_raidabilities.xml") Then
             MsgBox("_Fetish_mainhud_raidabilities.xml not found." & vbCr & vbCr & "Please run this program from the Plugins folder inside your FetishNightfall folder.", MsgBoxStyle.Critical, "File Not Found")

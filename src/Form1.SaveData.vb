@@ -192,19 +192,19 @@ Partial Public Class Form1
         nd13 = XMLdoc.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
         'doing this complicated mess because otherwise it saves the raidtext in a "CDATAsection" which Simple Bot doesn't like. Bad Bot.
         Dim str1, gstr1, tstr As String
-        Dim a, b0 As Integer
-        If RaidTextOK = True Then
+        Dim a, b As Integer
+        If RaidTextOk = True Then
             str1 = RaidText.Text
             a = InStr(str1, "(Spell/CA)")
-            b0 = InStr(str1, "(Character)")
+            b = InStr(str1, "(Character)")
             'If it isn't there, we'll add extra junk onto the beginning, and maybe the end as well.
-            If Not a = 1 And Not b0 = 1 Then str1 = "('" & str1
+            If Not a = 1 And Not b = 1 Then str1 = "('" & str1
             ' Searching the reversed string for the reversed token gives 1 only when the original
             ' ends with that token. In that case no closing "')" is added. In the example above,
             ' the text ends with "(Character)", so it is left open at the end.
             a = InStr(StrReverse(str1), ")AC/llepS(")
-            b0 = InStr(StrReverse(str1), ")retcarahC(")
-            If Not a = 1 And Not b0 = 1 Then str1 = str1 & "')"
+            b = InStr(StrReverse(str1), ")retcarahC(")
+            If Not a = 1 And Not b = 1 Then str1 = str1 & "')"
             'First, any "(Spell/CA)" that occurs at the beginning or end will be replaced with "(Parent.RA)##('" or "')##(Parent.RA)".
             'Then, we check for any in the middle and replace those with "')##(Parent.RA)##('"
             a = InStr(str1, "(Spell/CA)")
@@ -257,25 +257,25 @@ Partial Public Class Form1
             Loop
             ' The attribute gets a CR LF, the raidsay line twice, and "Activated=false", each line
             ' ended by CR LF. Each raidsay line uses the same converted text.
-            str1 = Chr(13).ToString & Chr(10).ToString & "raidsay=" & str1 & Chr(13).ToString & Chr(10).ToString & "raidsay=" & str1 & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
+            str1 = vbCrLf & "raidsay=" & str1 & vbCrLf & "raidsay=" & str1 & vbCrLf & "Activated=false" & vbCrLf
             nd13.Attributes.GetNamedItem("OnActivate").Value = str1
         Else
-            ' When RaidTextOK is False, the stored raw text is written unchanged and none of the
+            ' When RaidTextOk is False, the stored raw text is written unchanged and none of the
             ' conversion above applies.
             nd13.Attributes.GetNamedItem("OnActivate").Value = RaidTextRaw
         End If
 
         nd13 = XMLdoc.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
         'doing this complicated mess because otherwise it saves the grouptext in a "CDATAsection" which Simple Bot doesn't like. Bad Bot.
-        If GroupTextOK = True Then
+        If GroupTextOk = True Then
             gstr1 = GroupText.Text
             a = InStr(gstr1, "(Spell/CA)")
-            b0 = InStr(gstr1, "(Character)")
+            b = InStr(gstr1, "(Character)")
             'If it isn't there, we'll add extra junk onto the beginning, and maybe the end as well.
-            If Not a = 1 And Not b0 = 1 Then gstr1 = "('" & gstr1
+            If Not a = 1 And Not b = 1 Then gstr1 = "('" & gstr1
             a = InStr(StrReverse(gstr1), ")AC/llepS(")
-            b0 = InStr(StrReverse(gstr1), ")retcarahC(")
-            If Not a = 1 And Not b0 = 1 Then gstr1 = gstr1 & "')"
+            b = InStr(StrReverse(gstr1), ")retcarahC(")
+            If Not a = 1 And Not b = 1 Then gstr1 = gstr1 & "')"
             'First, any "(Spell/CA)" that occurs at the beginning or end will be replaced with "(Parent.RA)##('" or "')##(Parent.RA)".
             'Then, we check for any in the middle and replace those with "')##(Parent.RA)##('"
             a = InStr(gstr1, "(Spell/CA)")
@@ -302,7 +302,7 @@ Partial Public Class Form1
                 a = InStr(a + 1, gstr1, "(Character)")
             Loop
             ' Same layout as the raid text, with gsay lines instead.
-            gstr1 = Chr(13).ToString & Chr(10).ToString & "gsay=" & gstr1 & Chr(13).ToString & Chr(10).ToString & "gsay=" & gstr1 & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
+            gstr1 = vbCrLf & "gsay=" & gstr1 & vbCrLf & "gsay=" & gstr1 & vbCrLf & "Activated=false" & vbCrLf
             nd13.Attributes.GetNamedItem("OnActivate").Value = gstr1
         Else
             nd13.Attributes.GetNamedItem("OnActivate").Value = GroupTextRaw
@@ -310,19 +310,19 @@ Partial Public Class Form1
 
         nd13 = XMLdoc.FirstChild.NextSibling.FirstChild.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling.NextSibling
         'doing this complicated mess because otherwise it saves the tell in a "CDATAsection" which Simple Bot doesn't like. Bad Bot.
-        If TellTextOK = True Then
+        If TellTextOk = True Then
             tstr = TellText.Text
-            ' Every tell text starts with a space after this line, so a and b0 can never be 1
+            ' Every tell text starts with a space after this line, so a and b can never be 1
             ' below. The "('" prefix is always added, and the a = 1 branches in the two tell loops
             ' never run.
             If Mid(tstr, 1, 1) <> " " Then tstr = " " & tstr
             a = InStr(tstr, "(Spell/CA)")
-            b0 = InStr(tstr, "(Character)")
+            b = InStr(tstr, "(Character)")
             'If it isn't there, we'll add extra junk onto the beginning, and maybe the end as well.
-            If Not a = 1 And Not b0 = 1 Then tstr = "('" & tstr
+            If Not a = 1 And Not b = 1 Then tstr = "('" & tstr
             a = InStr(StrReverse(tstr), ")AC/llepS(")
-            b0 = InStr(StrReverse(tstr), ")retcarahC(")
-            If Not a = 1 And Not b0 = 1 Then tstr = tstr & "')"
+            b = InStr(StrReverse(tstr), ")retcarahC(")
+            If Not a = 1 And Not b = 1 Then tstr = tstr & "')"
             'First, any "(Spell/CA)" that occurs at the beginning or end will be replaced with "(Parent.RA)##('" or "')##(Parent.RA)".
             'Then, we check for any in the middle and replace those with "')##(Parent.RA)##('"
             a = InStr(tstr, "(Spell/CA)")
@@ -350,7 +350,7 @@ Partial Public Class Form1
             Loop
             ' Each tell line puts the target reference and ## ahead of the converted text, and the
             ' line is written twice like the raid and group lines.
-            tstr = Chr(13).ToString & Chr(10).ToString & "tell=(Parent.Parent.RATar)##" & tstr & Chr(13).ToString & Chr(10).ToString & "tell=(Parent.Parent.RATar)##" & tstr & Chr(13).ToString & Chr(10).ToString & "Activated=false" & Chr(13).ToString & Chr(10).ToString
+            tstr = vbCrLf & "tell=(Parent.Parent.RATar)##" & tstr & vbCrLf & "tell=(Parent.Parent.RATar)##" & tstr & vbCrLf & "Activated=false" & vbCrLf
             nd13.Attributes.GetNamedItem("OnActivate").Value = tstr
         Else
             nd13.Attributes.GetNamedItem("OnActivate").Value = TellTextRaw
