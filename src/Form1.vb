@@ -6,20 +6,20 @@ Partial Public Class Form1
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Because both directions share one table, a display name that equals some real name would use
-    ''' the same key. The indexer would silently overwrite that entry, and Add would throw
-    ''' ArgumentException. Keys use the default comparer, so lookups are case-sensitive.
+    ''' The six tables map a class name, as listed in the Class boxes, to the spell name or id of
+    ''' one of a set's three slots. Form1_Load fills them. Keys use the default comparer, so
+    ''' lookups are case-sensitive.
     ''' </summary>
-    Public SpellList1 As New Hashtable() 'New "match table" -display name to real name (both directions)
+    Public SpellList1 As New Hashtable() 'class name to the first slot's spell name
     ''' <summary>
-    ''' Looking up a key that is not present returns Nothing rather than throwing. Any caller that
-    ''' indexes these tables must check for Nothing before it uses the result.
+    ''' Looking up a key that is not present returns Nothing rather than throwing. The Class box
+    ''' handlers put that into a text box, which shows it as empty.
     ''' </summary>
-    Public SpellList1n As New Hashtable() 'New "match table" "display name" to "real name" (simple)
-    Public SpellList2 As New Hashtable 'New "match table" (sort of) - Now only "fetish name" to "squishid_button", along with each squishid and button number, button number with squish id, all with "#" between
-    Public SpellList2n As New Hashtable() 'New "match table" "fetish name" to "squishid_button" simple
-    Public SpellList3 As New Hashtable 'list of commands in each slot (eg Mjolnir = SMITE,RUPT,RATTLE1)
-    Public SpellList3n As New Hashtable 'Same as SpellList3 simple, the first 2 letters only from the last string (eg Mjolnir = RUPT,RATTLE1)
+    Public SpellList1n As New Hashtable() 'class name to the first slot's spell id
+    Public SpellList2 As New Hashtable 'class name to the second slot's spell name
+    Public SpellList2n As New Hashtable() 'class name to the second slot's spell id
+    Public SpellList3 As New Hashtable 'class name to the third slot's spell name
+    Public SpellList3n As New Hashtable 'class name to the third slot's spell id
     ''' <summary>
     ''' This stays Nothing until code assigns it. Path methods such as Path.Combine throw on a
     ''' Nothing argument, so it must be set before it is used to build a file path.
